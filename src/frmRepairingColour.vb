@@ -1,0 +1,36 @@
+Public Class frmRepairingColour
+
+    ''' <summary>
+    ''' Cycle is green, red, blue; any other colour, including the starting black, becomes green. At
+    ''' 70 ms ticks a full cycle takes 210 ms.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
+        If Me.BackColor = Color.Green Then
+            Me.BackColor = Color.Red
+        ElseIf Me.BackColor = Color.Red Then
+            Me.BackColor = Color.Blue
+        Else
+            Me.BackColor = Color.Green
+        End If
+    End Sub
+
+    Private Sub frmRepairingColour_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If Timer1.Enabled = True Then
+            Dim strAnswer As Integer
+            strAnswer = MsgBox("Are you sure that you want to stop the repair?", vbYesNo, "Question...")
+            If strAnswer = vbNo Then
+                e.Cancel = True
+            Else
+                frmMain.cmdStart.Text = "Start"
+                Timer1.Enabled = False
+                Me.BackColor = Color.Black ' When the form closes always set form back to black
+            End If
+
+        Else
+            ' Closing is refused whenever the timer is stopped.
+            e.Cancel = True
+
+        End If
+
+    End Sub
+End Class

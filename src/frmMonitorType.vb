@@ -24,5 +24,7 @@ Public Class frmMonitorType
         ' This makes the main button's next click stop the repair rather than open this dialog
         ' again.
         frmMain.cmdStart.Text = "Stop!"
+        ' Ends ShowDialog with OK; under Mono a hidden dialog alone leaves the main window disabled.
+        Me.DialogResult = DialogResult.OK
     End Sub
 End Class

@@ -25,6 +25,6 @@ Public Class frmMonitorType
         ' again.
         frmMain.cmdStart.Text = "Stop!"
         ' Ends ShowDialog with OK; under Mono a hidden dialog alone leaves the main window disabled.
-        Me.DialogResult = DialogResult.OK
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 End Class

@@ -25,8 +25,9 @@ Public Class frmRepairingBW
             End If
 
         Else
-            ' While stopped, closing is always refused, so the window stays open.
-            e.Cancel = True
+            ' While stopped, the user may not close it, so it stays open for the warning's start;
+            ' an application exit or Windows shutdown still closes it.
+            e.Cancel = (e.CloseReason = System.Windows.Forms.CloseReason.UserClosing)
 
         End If
 

@@ -27,8 +27,9 @@ Public Class frmRepairingColour
             End If
 
         Else
-            ' Closing is refused whenever the timer is stopped.
-            e.Cancel = True
+            ' While stopped, the user may not close it, so it stays open for the warning's start;
+            ' an application exit or Windows shutdown still closes it.
+            e.Cancel = (e.CloseReason = System.Windows.Forms.CloseReason.UserClosing)
 
         End If
 

@@ -128,12 +128,21 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    <Fact>
-    Sub RepairWindowRefusesToCloseWhileNotFlashing()
+    <Theory, InlineData(True), InlineData(False)>
+    Sub WhileNotFlashingTheRepairWindowRefusesTheUserButNotAnExit(blackAndWhite As Boolean)
         Run(Sub()
-                ChooseMonitor(False)
-                Forms.frmRepairingColour.Close()
-                Assert.True(Forms.frmRepairingColour.Visible)
+                ChooseMonitor(blackAndWhite)
+                Dim repair As Form = If(blackAndWhite, CType(Forms.frmRepairingBW, Form), Forms.frmRepairingColour)
+                repair.Close()
+                Assert.True(repair.Visible)
+                ' The main window ends the process when it closes, so only the repair window is left.
+                Forms.frmMain.Dispose()
+                Forms.frmMonitorType.Dispose()
+                If blackAndWhite Then Forms.frmReadMeBW.Dispose() Else Forms.frmReadMeColour.Dispose()
+                Dim exiting As New ComponentModel.CancelEventArgs
+                Application.Exit(exiting)
+                Assert.False(exiting.Cancel)
+                Assert.True(repair.IsDisposed)
             End Sub)
     End Sub
 

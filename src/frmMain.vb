@@ -14,8 +14,8 @@ Public Class frmMain
         If cmdStart.Text = "Start" Then
             frmMonitorType.ShowDialog()
         Else
-            Dim cmdStop As MsgBoxResult = MsgBox("Are you sure that you want to stop the repair?", MsgBoxStyle.YesNo, "Question...")
-            If cmdStop = MsgBoxResult.Yes Then
+            Dim answer As MsgBoxResult = MsgBox("Are you sure that you want to stop the repair?", MsgBoxStyle.YesNo, "Question...")
+            If answer = MsgBoxResult.Yes Then
                 frmRepairingBW.Hide()
                 frmRepairingColour.Hide()
                 cmdStart.Text = "Start"

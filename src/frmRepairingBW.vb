@@ -14,9 +14,9 @@ Public Class frmRepairingBW
 
     Private Sub frmRepairingBW_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Timer1.Enabled = True Then
-            Dim strAnswer As Integer
-            strAnswer = MsgBox("Are you sure that you want to stop the repair?", vbYesNo, "Question...")
-            If strAnswer = vbNo Then
+            Dim answer As Integer
+            answer = MsgBox("Are you sure that you want to stop the repair?", vbYesNo, "Question...")
+            If answer = vbNo Then
                 e.Cancel = True
             Else
                 frmMain.cmdStart.Text = "Start"
